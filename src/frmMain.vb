@@ -392,7 +392,7 @@ ErrorHandler:
         Dim dbRgNW1 As Double = 1 / (1 / (1 / (1 / dbR11 + 1 / dbR12) + 1 / (1 / dbR13 + 1 / dbR14)) + 1 / dbR15)
 
         ' Above 1.0E+200 an open placeholder dominates the result (all fields empty gives about
-        ' 2E+249), so it is shown blank rather than as a huge number.
+        ' 5E+249), so it is shown blank rather than as a huge number.
         If dbRgNW1 > 1.0E+200 Then
             lblRgNW1.Text = ""
         Else
