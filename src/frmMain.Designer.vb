@@ -79,7 +79,7 @@ Partial Class frmMain
         Me.Label39 = New System.Windows.Forms.Label()
         Me.btCp = New System.Windows.Forms.Button()
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
-        Me.brCr = New System.Windows.Forms.Button()
+        Me.btCr = New System.Windows.Forms.Button()
         Me.btCNW1 = New System.Windows.Forms.Button()
         Me.btCNW2 = New System.Windows.Forms.Button()
         Me.btEReihen = New System.Windows.Forms.Button()
@@ -617,17 +617,17 @@ Partial Class frmMain
         Me.ToolTip.SetToolTip(Me.btCp, "Löscht R1 ... R5")
         Me.btCp.UseVisualStyleBackColor = False
         '
-        'brCr
+        'btCr
         '
-        Me.brCr.BackColor = System.Drawing.Color.Red
-        Me.brCr.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.brCr.Location = New System.Drawing.Point(468, 149)
-        Me.brCr.Name = "brCr"
-        Me.brCr.Size = New System.Drawing.Size(69, 30)
-        Me.brCr.TabIndex = 61
-        Me.brCr.Text = "Cr"
-        Me.ToolTip.SetToolTip(Me.brCr, "Löscht R1 ... R5")
-        Me.brCr.UseVisualStyleBackColor = False
+        Me.btCr.BackColor = System.Drawing.Color.Red
+        Me.btCr.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btCr.Location = New System.Drawing.Point(468, 149)
+        Me.btCr.Name = "btCr"
+        Me.btCr.Size = New System.Drawing.Size(69, 30)
+        Me.btCr.TabIndex = 61
+        Me.btCr.Text = "Cr"
+        Me.ToolTip.SetToolTip(Me.btCr, "Löscht R1 ... R5")
+        Me.btCr.UseVisualStyleBackColor = False
         '
         'btCNW1
         '
@@ -1077,7 +1077,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Label41)
         Me.Controls.Add(Me.Label40)
         Me.Controls.Add(Me.Label24)
-        Me.Controls.Add(Me.brCr)
+        Me.Controls.Add(Me.btCr)
         Me.Controls.Add(Me.btCp)
         Me.Controls.Add(Me.Label39)
         Me.Controls.Add(Me.Label37)
@@ -1187,7 +1187,7 @@ Partial Class frmMain
     Friend WithEvents Label39 As Label
     Friend WithEvents btCp As Button
     Friend WithEvents ToolTip As ToolTip
-    Friend WithEvents brCr As Button
+    Friend WithEvents btCr As Button
     Friend WithEvents Label24 As Label
     Friend WithEvents Label40 As Label
     Friend WithEvents Label41 As Label

@@ -143,7 +143,7 @@ ErrorHandler:
         lblRgP.Text = "ERROR"
     End Sub
 
-    Private Sub BrCr_Click(sender As Object, e As EventArgs) Handles brCr.Click
+    Private Sub BtCr_Click(sender As Object, e As EventArgs) Handles btCr.Click
         txtR6.Text = ""
         txtR7.Text = ""
         txtR8.Text = ""

@@ -93,7 +93,7 @@ Public Class FrmMainTests
     Public Sub LoeschKnoepfe_LeerenIhreGruppe()
         Dim gruppen = {
             ({form.txtR1, form.txtR2, form.txtR3, form.txtR4, form.txtR5}, form.lblRgP, form.btCp),
-            ({form.txtR6, form.txtR7, form.txtR8, form.txtR9, form.txtR10}, form.lblRgR, form.brCr),
+            ({form.txtR6, form.txtR7, form.txtR8, form.txtR9, form.txtR10}, form.lblRgR, form.btCr),
             ({form.txtR11, form.txtR12, form.txtR13, form.txtR14, form.txtR15}, form.lblRgNW1, form.btCNW1),
             ({form.txtR16, form.txtR17, form.txtR18, form.txtR19, form.txtR20, form.txtR21}, form.lblRgNW2, form.btCNW2)}
         For Each gruppe In gruppen
